@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Xunit
@@ -38,8 +37,9 @@ Public Class MainFormTests
 		Using program As Process = Process.Start(info)
 			Dim ended As Boolean = program.WaitForExit(4000)
 			If Not ended Then program.Kill()
-			Assert.False(ended, program.StandardError.ReadToEnd())
-			Assert.Equal("", program.StandardError.ReadToEnd())
+			Dim errors As String = program.StandardError.ReadToEnd()
+			Assert.False(ended, errors)
+			Assert.Equal("", errors)
 		End Using
 	End Sub
 
