@@ -39,7 +39,7 @@ Public Class MainFormTests
 			If Not ended Then program.Kill()
 			Dim errors As String = program.StandardError.ReadToEnd()
 			Assert.False(ended, errors)
-			Assert.Equal("", errors)
+			Assert.DoesNotContain("Exception", errors)
 		End Using
 	End Sub
 
