@@ -7,12 +7,12 @@ Public Partial Class MainForm
 	
 	Sub BtnCalculateClick(sender As Object, e As EventArgs)
 		Try
-		' Empty, decimal or too-large text throws here and reaches the Catch below.
-		Dim percent As Integer = Convert.ToInt32(txtPercent.Text)
-		Dim cost As Integer = Convert.ToInt32(txtCost.Text)
-		' / divides as Double; CInt then rounds half to even, so cost 25 at 10% gives tax 2.
-		Dim taxresult As Integer = CInt(cost * (percent / 100))
-		Dim total As Integer = taxresult + cost
+		' Empty, non-numeric or too-large text throws here and reaches the Catch below.
+		Dim percent As Decimal = Convert.ToDecimal(txtPercent.Text)
+		Dim cost As Decimal = Convert.ToDecimal(txtCost.Text)
+		' Math.Round rounds the tax to the cent, half to even, so cost 0.25 at 10% gives tax 0.02.
+		Dim taxresult As Decimal = Math.Round(cost * (percent / 100), 2)
+		Dim total As Decimal = taxresult + cost
 		MessageBox.Show("The total cost is " & total & ".", "Result", MessageBoxButtons.OK, MessageBoxIcon.Information)
 		Catch
 			MessageBox.Show("Something went wrong. Make sure you enter numeric characters in both boxes.", "Oops...", MessageBoxButtons.OK, MessageBoxIcon.Error)

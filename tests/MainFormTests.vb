@@ -45,7 +45,7 @@ Public Class MainFormTests
 
 	<Fact>
 	Public Sub CalculateShowsCostPlusTax()
-		Assert.Equal({"Result", "The total cost is 27."}, ClickAndReadBox("btnCalculate", "25", "10"))
+		Assert.Equal({"Result", "The total cost is 21.64."}, ClickAndReadBox("btnCalculate", "19.99", "8.25"))
 	End Sub
 
 	<Fact>
